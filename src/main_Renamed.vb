@@ -9,7 +9,7 @@ Option Explicit On
 Friend Class main_Renamed
 	Inherits System.Windows.Forms.Form
 	Public Sub ameer_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ameer.Click
-        BOILe.Show()
+        boiler1.Show()
 	End Sub
 	Public Sub are_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles are.Click
         area.Show()
@@ -21,13 +21,13 @@ Friend Class main_Renamed
         boiler1.Show()
 	End Sub
 	Public Sub capacity_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles capacity.Click
-        cap.Show()
+        WaterTankForm.Show()
 	End Sub
 	Public Sub ch_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ch.Click
         chilled.Show()
 	End Sub
 	Public Sub co2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles co2.Click
-        CO22.Show()
+        PipeSizeForm.Show()
 	End Sub
 	Public Sub condit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles condit.Click
         fcor_Cable.Show()
@@ -43,10 +43,10 @@ Friend Class main_Renamed
 		End
 	End Sub
 	Public Sub energy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles energy.Click
-        ener.Show()
+        EnergyConverterForm.Show()
 	End Sub
 	Public Sub fgauge_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fgauge.Click
-
+        ComboHandlersForm.Show()
 	End Sub
 	Public Sub fm200_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fm200.Click
         FM20.Show()
@@ -67,19 +67,19 @@ Friend Class main_Renamed
         gas1.Show()
     End Sub
     Public Sub hoursepower_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hoursepower.Click
-        fho.Show()
+        PowerCalculatorForm.Show()
     End Sub
     Public Sub length1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles length1.Click
         length.Show()
     End Sub
     Public Sub losses_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles losses.Click
-        los.Show()
+        DarcyLossForm.Show()
     End Sub
     Public Sub mchart_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mchart.Click
 
     End Sub
     Public Sub MELE_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MELE.Click
-        FEL.Show()
+        LightingConverterForm.Show()
     End Sub
     Public Sub mfan_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mfan.Click
         FCFM.Show()
@@ -121,7 +121,7 @@ Friend Class main_Renamed
         volume.Show()
     End Sub
     Public Sub ri_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ri.Click
-        Form2.Show()
+        shahd.Show()
     End Sub
     Public Sub SITEM_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SITEM.Click
         SITE_Renamed.Show()
@@ -140,7 +140,7 @@ Friend Class main_Renamed
         fvelocity.Show()
     End Sub
     Public Sub wat_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles wat.Click
-        ffuc.Show()
+        SizeChartForm.Show()
     End Sub
     Public Sub XDS_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles XDS.Click
         Form3.Show()
@@ -174,11 +174,11 @@ Friend Class main_Renamed
     End Sub
 
     Private Sub TablesAndDiagramsToDetermineShortCirCuitCurrentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TablesAndDiagramsToDetermineShortCirCuitCurrentToolStripMenuItem.Click
-        kh.Show()
+        ShortCircuitForm.Show()
     End Sub
 
     Private Sub CooliongTowerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CooliongTowerToolStripMenuItem.Click
-        cooling.Show()
+        CoolingLoadForm.Show()
     End Sub
 
     Private Sub فنالمناظرةToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dec.Click

@@ -1,0 +1,23 @@
+Imports System.IO
+
+Public Class FilesWindowTests
+    <Fact> Sub SearchesAFolderTreeAndAppendsTheListToDataTxt()
+        Dim root = Path.Combine(Path.GetTempPath(), "draftsman-files-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(root, "one"))
+        Directory.CreateDirectory(Path.Combine(root, "two"))
+        File.WriteAllText(Path.Combine(root, "plan.dwg"), "")
+        File.WriteAllText(Path.Combine(root, "one", "detail.dwg"), "")
+        File.WriteAllText(Path.Combine(root, "one", "notes.txt"), "")
+        Dim window = Open(Of Global.draftsman.files)("fiiles")
+        window.Dir1.Path = root
+        window.text2.Text = "*.dwg"
+        window.Command2.PerformClick()
+        Assert.Equal({"plan.dwg", "detail.dwg"}, window.List1.Items.Cast(Of String)())
+        Assert.Equal(" عدد الملفات التى وجدت هو >> 2 عدد المجلدات هو >> 3", window.Text3.Text)
+
+        Dim data = Global.draftsman.My.MyProject.Application.Info.DirectoryPath & "\data.txt"
+        Dim before = If(File.Exists(data), File.ReadAllText(data), "")
+        window.Command1.PerformClick()
+        Assert.Equal(before & "plan.dwg" & vbCrLf & "detail.dwg" & vbCrLf, File.ReadAllText(data))
+    End Sub
+End Class
