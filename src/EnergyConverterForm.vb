@@ -33,7 +33,7 @@ Friend Class EnergyConverterForm
 		Text3.Text = CStr(Val(CStr(j)) * 1.341)
 		Text4.Text = CStr(Val(CStr(j)) * 367000)
 		Text5.Text = CStr(Val(CStr(j)) * 858.84)
-		Text6.Text = CStr(Val(CStr(j)) * 3.413)
+		Text6.Text = CStr(Val(CStr(j)) * 3413)
 	End Sub
 	Private Sub Text3_KeyUp(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text3.KeyUp
 		Dim KeyCode As Short = eventArgs.KeyCode
@@ -44,7 +44,7 @@ Friend Class EnergyConverterForm
 		Text2.Text = CStr(Val(CStr(j)) * 0.7457)
 		Text4.Text = CStr(Val(CStr(j)) * 274000)
 		Text5.Text = CStr(Val(CStr(j)) * 644.2)
-		Text6.Text = CStr(Val(CStr(j)) * 2.545)
+		Text6.Text = CStr(Val(CStr(j)) * 2545)
 	End Sub
 	Private Sub Text4_KeyUp(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text4.KeyUp
 		Dim KeyCode As Short = eventArgs.KeyCode
@@ -53,7 +53,7 @@ Friend Class EnergyConverterForm
 		j = Val(Text4.Text)
 		Text1.Text = CStr(Val(CStr(j)) * 9.807)
 		Text2.Text = CStr(Val(CStr(j)) * 0.00000272)
-		Text3.Text = CStr(Val(CStr(j)) * 0.0000365)
+		Text3.Text = CStr(Val(CStr(j)) * 0.00000365)
 		Text5.Text = CStr(Val(CStr(j)) * 0.00234)
 		Text6.Text = CStr(Val(CStr(j)) * 0.00929)
 	End Sub
@@ -62,8 +62,8 @@ Friend Class EnergyConverterForm
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim j As Double
 		j = Val(Text5.Text)
-		Text1.Text = CStr(Val(CStr(j)) * 4.186)
-		Text2.Text = CStr(Val(CStr(j)) * 0.0016)
+		Text1.Text = CStr(Val(CStr(j)) * 4186)
+		Text2.Text = CStr(Val(CStr(j)) * 0.00116)
 		Text3.Text = CStr(Val(CStr(j)) * 0.00156)
 		Text4.Text = CStr(Val(CStr(j)) * 426.9)
 		Text6.Text = CStr(Val(CStr(j)) * 3.96)
@@ -73,9 +73,9 @@ Friend Class EnergyConverterForm
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim j As Double
 		j = Val(Text6.Text)
-		Text1.Text = CStr(Val(CStr(j)) * 1.055)
+		Text1.Text = CStr(Val(CStr(j)) * 1055)
 		Text2.Text = CStr(Val(CStr(j)) * 0.000293)
-		Text3.Text = CStr(Val(CStr(j)) * 0.00093)
+		Text3.Text = CStr(Val(CStr(j)) * 0.000393)
 		Text4.Text = CStr(Val(CStr(j)) * 107.6)
 		Text5.Text = CStr(Val(CStr(j)) * 0.253)
 	End Sub

@@ -16,25 +16,25 @@ Friend Class PipeSizeForm
 			' Area times height times 1.35, so 20 m2 and 4 m give 108. Text3 is written before the
 			' pipe check below, which reads it back from the text.
 			Me.Text3.Text = Me.Text1.Text * Me.Text2.Text * 1.35
+			Me.Text5.Text = Val(((Me.Text3.Text)) / (45))
 		End If
 		If IsNumeric(Me.Text3.Text) And IsNumeric(Me.Text6.Text) And IsNumeric(Me.Text4.Text) Then
 			' Gas per room nozzle times the nozzles on the pipe, so 108 / 6 * 2 = 36 falls in the
 			' "1/2" band. A zero in Text4 gives a non-finite Double here rather than an exception,
 			' and that value matches no band.
 			soso = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
-			' A value above 1045, or one in the gaps between bands such as 59 to 60, matches no
-			' branch and leaves Text7 unchanged.
+			' A value above 1045 matches no branch and leaves Text7 unchanged.
 			If soso <= 59 Then
 				Me.Text7.Text = "1/2"
-			ElseIf soso <= 123 And soso > 60 Then 
+			ElseIf soso <= 123 And soso > 59 Then 
 				Me.Text7.Text = "3/4"
-			ElseIf soso <= 177 And soso > 124 Then 
+			ElseIf soso <= 177 And soso > 123 Then 
 				Me.Text7.Text = "1"
-			ElseIf soso <= 363 And soso > 178 Then 
+			ElseIf soso <= 363 And soso > 177 Then 
 				Me.Text7.Text = "11/4"
-			ElseIf soso <= 545 And soso > 364 Then 
+			ElseIf soso <= 545 And soso > 363 Then 
 				Me.Text7.Text = "11/2"
-			ElseIf soso <= 1045 And soso > 546 Then 
+			ElseIf soso <= 1045 And soso > 545 Then 
 				Me.Text7.Text = "2"
 			End If
 		End If
@@ -45,20 +45,21 @@ Friend Class PipeSizeForm
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		If IsNumeric(Me.Text1.Text) And IsNumeric(Me.Text2.Text) Then
 			Me.Text3.Text = Me.Text1.Text * Me.Text2.Text * 1.35
+			Me.Text5.Text = Val(((Me.Text3.Text)) / (45))
 		End If
 		If IsNumeric(Me.Text3.Text) And IsNumeric(Me.Text6.Text) And IsNumeric(Me.Text4.Text) Then
 			soso = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
 			If soso <= 59 Then
 				Me.Text7.Text = "1/2"
-			ElseIf soso <= 123 And soso > 60 Then 
+			ElseIf soso <= 123 And soso > 59 Then 
 				Me.Text7.Text = "3/4"
-			ElseIf soso <= 177 And soso > 124 Then 
+			ElseIf soso <= 177 And soso > 123 Then 
 				Me.Text7.Text = "1"
-			ElseIf soso <= 363 And soso > 178 Then 
+			ElseIf soso <= 363 And soso > 177 Then 
 				Me.Text7.Text = "11/4"
-			ElseIf soso <= 545 And soso > 364 Then 
+			ElseIf soso <= 545 And soso > 363 Then 
 				Me.Text7.Text = "11/2"
-			ElseIf soso <= 1045 And soso > 546 Then 
+			ElseIf soso <= 1045 And soso > 545 Then 
 				Me.Text7.Text = "2"
 			End If
 		End If
@@ -67,22 +68,22 @@ Friend Class PipeSizeForm
 	Private Sub Text2_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text2.TextChanged
 		If IsNumeric(Me.Text2.Text) And IsNumeric(Me.Text1.Text) Then
 			Me.Text3.Text = Me.Text1.Text * Me.Text2.Text * 1.35
-			' The raw quotient is shown, so 108 / 45 gives 2.4. Only this handler writes Text5.
+			' The raw quotient is shown, so 108 / 45 gives 2.4.
 			Me.Text5.Text = Val(((Me.Text3.Text)) / (45))
 		End If
 		If IsNumeric(Me.Text3.Text) And IsNumeric(Me.Text6.Text) And IsNumeric(Me.Text4.Text) Then
 			soso = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
 			If soso <= 59 Then
 				Me.Text7.Text = "1/2"
-			ElseIf soso <= 123 And soso > 60 Then 
+			ElseIf soso <= 123 And soso > 59 Then 
 				Me.Text7.Text = "3/4"
-			ElseIf soso <= 177 And soso > 124 Then 
+			ElseIf soso <= 177 And soso > 123 Then 
 				Me.Text7.Text = "1"
-			ElseIf soso <= 363 And soso > 178 Then 
+			ElseIf soso <= 363 And soso > 177 Then 
 				Me.Text7.Text = "11/4"
-			ElseIf soso <= 545 And soso > 364 Then 
+			ElseIf soso <= 545 And soso > 363 Then 
 				Me.Text7.Text = "11/2"
-			ElseIf soso <= 1045 And soso > 546 Then 
+			ElseIf soso <= 1045 And soso > 545 Then 
 				Me.Text7.Text = "2"
 			End If
 		End If
@@ -93,15 +94,15 @@ Friend Class PipeSizeForm
 			soso = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
 			If soso <= 59 Then
 				Me.Text7.Text = "1/2"
-			ElseIf soso <= 123 And soso > 60 Then 
+			ElseIf soso <= 123 And soso > 59 Then 
 				Me.Text7.Text = "3/4"
-			ElseIf soso <= 177 And soso > 124 Then 
+			ElseIf soso <= 177 And soso > 123 Then 
 				Me.Text7.Text = "1"
-			ElseIf soso <= 363 And soso > 178 Then 
+			ElseIf soso <= 363 And soso > 177 Then 
 				Me.Text7.Text = "11/4"
-			ElseIf soso <= 545 And soso > 364 Then 
+			ElseIf soso <= 545 And soso > 363 Then 
 				Me.Text7.Text = "11/2"
-			ElseIf soso <= 1045 And soso > 546 Then 
+			ElseIf soso <= 1045 And soso > 545 Then 
 				Me.Text7.Text = "2"
 			End If
 		End If
@@ -114,15 +115,15 @@ Friend Class PipeSizeForm
 			soso = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
 			If soso <= 59 Then
 				Me.Text7.Text = "1/2"
-			ElseIf soso <= 123 And soso > 60 Then 
+			ElseIf soso <= 123 And soso > 59 Then 
 				Me.Text7.Text = "3/4"
-			ElseIf soso <= 177 And soso > 124 Then 
+			ElseIf soso <= 177 And soso > 123 Then 
 				Me.Text7.Text = "1"
-			ElseIf soso <= 363 And soso > 178 Then 
+			ElseIf soso <= 363 And soso > 177 Then 
 				Me.Text7.Text = "11/4"
-			ElseIf soso <= 545 And soso > 364 Then 
+			ElseIf soso <= 545 And soso > 363 Then 
 				Me.Text7.Text = "11/2"
-			ElseIf soso <= 1045 And soso > 546 Then 
+			ElseIf soso <= 1045 And soso > 545 Then 
 				Me.Text7.Text = "2"
 			End If
 		End If
@@ -133,15 +134,15 @@ Friend Class PipeSizeForm
 			soso = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
 			If soso <= 59 Then
 				Me.Text7.Text = "1/2"
-			ElseIf soso <= 123 And soso > 60 Then 
+			ElseIf soso <= 123 And soso > 59 Then 
 				Me.Text7.Text = "3/4"
-			ElseIf soso <= 177 And soso > 124 Then 
+			ElseIf soso <= 177 And soso > 123 Then 
 				Me.Text7.Text = "1"
-			ElseIf soso <= 363 And soso > 178 Then 
+			ElseIf soso <= 363 And soso > 177 Then 
 				Me.Text7.Text = "11/4"
-			ElseIf soso <= 545 And soso > 364 Then 
+			ElseIf soso <= 545 And soso > 363 Then 
 				Me.Text7.Text = "11/2"
-			ElseIf soso <= 1045 And soso > 546 Then 
+			ElseIf soso <= 1045 And soso > 545 Then 
 				Me.Text7.Text = "2"
 			End If
 		End If
