@@ -558,13 +558,32 @@ Partial Friend Class ShortCircuitForm
 		End Select 
 	End Sub
 	
+	Private Sub Combo2_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo2.SelectedIndexChanged
+		FillCurrentRow(Combo2, Text22, Text23, Text24, Text25, Text26, Text27, Text28, Text29, Text30,
+			Text31, Text32, Text33, Text34, Text35, Text36, Text37, Text38, Text39, Text40, Text41, Text42)
+	End Sub
+	
+	''' <summary>
+	''' Combo4 lists the same currents beside row 4, Text64 to Text84, and fills that row from the
+	''' same table. Text84 sits at x=8 and Text64 at x=488, like Text42 and Text22.
+	''' </summary>
+	Private Sub Combo4_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo4.SelectedIndexChanged
+		FillCurrentRow(Combo4, Text64, Text65, Text66, Text67, Text68, Text69, Text70, Text71, Text72,
+			Text73, Text74, Text75, Text76, Text77, Text78, Text79, Text80, Text81, Text82, Text83, Text84)
+	End Sub
+	
 	''' <summary>
 	''' Fills the middle row, Text22 to Text42, with the current in kA left at the cable end. The
 	''' index follows Combo2's item order: 0 is 100 kA, 1 is 90 kA, and so on down to 18 for 1 kA.
 	''' Text42 sits at x=8 under Text21, and Text22 sits at x=488 under Text1. The two rows are read
-	''' by column, so box N here must stay in the same column as its partner in the top row.
+	''' by column, so box N here must stay in the same column as its partner in the top row. The
+	''' parameters are named after Combo2 and row 2's boxes; Combo4's handler passes row 4's boxes.
 	''' </summary>
-	Private Sub Combo2_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo2.SelectedIndexChanged
+	Private Sub FillCurrentRow(ByVal Combo2 As ComboBox, ByVal Text22 As TextBox, ByVal Text23 As TextBox, ByVal Text24 As TextBox,
+			ByVal Text25 As TextBox, ByVal Text26 As TextBox, ByVal Text27 As TextBox, ByVal Text28 As TextBox, ByVal Text29 As TextBox,
+			ByVal Text30 As TextBox, ByVal Text31 As TextBox, ByVal Text32 As TextBox, ByVal Text33 As TextBox, ByVal Text34 As TextBox,
+			ByVal Text35 As TextBox, ByVal Text36 As TextBox, ByVal Text37 As TextBox, ByVal Text38 As TextBox, ByVal Text39 As TextBox,
+			ByVal Text40 As TextBox, ByVal Text41 As TextBox, ByVal Text42 As TextBox)
 		
 		' There are 19 items and Cases 0 to 18. As in the other handlers, an index with no Case
 		' leaves the row unchanged.
