@@ -14,11 +14,17 @@ Friend Module Ui
         For Each old As T In Application.OpenForms.OfType(Of T)().ToList()
             old.Close()
         Next
-        ' Until main_Renamed is in the build: the default instance that the item's handler shows.
-        Dim forms = Global.draftsman.My.MyProject.Forms
-        Dim window As T = CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
-        window.Show()
-        Return window
+        Dim main = Global.draftsman.My.MyProject.Forms.main_Renamed
+        main.Show()
+        MenuItems(main.MainMenu1.Items).Single(Function(menuItem) menuItem.Name = item).PerformClick()
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
+    ''' <summary>
+    ''' Every menu item of a menu, submenus included.
+    ''' </summary>
+    Function MenuItems(ByVal items As ToolStripItemCollection) As IEnumerable(Of ToolStripMenuItem)
+        Return items.OfType(Of ToolStripMenuItem)().SelectMany(Function(item) {item}.Concat(MenuItems(item.DropDownItems)))
     End Function
 
     ''' <summary>
