@@ -21,7 +21,7 @@ Friend Class EnergyConverterForm
 		Text2.Text = CStr(Val(CStr(j)) * 0.000000278)
 		Text3.Text = CStr(Val(CStr(j)) * 0.000000373)
 		Text4.Text = CStr(Val(CStr(j)) * 0.102)
-		Text5.Text = CStr(Val(CStr(j)) * 0.00023)
+		Text5.Text = CStr(Val(CStr(j)) * 0.000239)
 		Text6.Text = CStr(Val(CStr(j)) * 0.000948)
 	End Sub
 	Private Sub Text2_KeyUp(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text2.KeyUp

@@ -11,44 +11,44 @@ Friend Class chilled
 		' The check keeps non-numeric text, such as an empty box, from being compared with a
 		' number; with Option Strict Off each comparison converts the text to a number.
 		If IsNumeric(Combo1.Text) Then
-			' A value in no band, such as 0, 2.5 or 1701, leaves both boxes showing the last size
+			' A value in no band, such as 0 or 1701, leaves both boxes showing the last size
 			' found.
-			If Combo1.Text = 1 Or Combo1.Text = 2 Then
+			If Combo1.Text >= 1 And Combo1.Text <= 2 Then
 				Text1.Text = "1/2"
 				' Millimetres are the inch size times 25.4, rounded for display: 1-1/4 inch gives
 				' 31.75, shown as 31.8.
 				Text2.Text = "12.7"
-			ElseIf Combo1.Text = 3 Or Combo1.Text = 4 Then 
+			ElseIf Combo1.Text > 2 And Combo1.Text <= 4 Then 
 				Text1.Text = "3/4"
 				Text2.Text = "19"
-			ElseIf Combo1.Text >= 5 And Combo1.Text <= 7.5 Then 
+			ElseIf Combo1.Text > 4 And Combo1.Text <= 7.5 Then 
 				Text1.Text = "1"
 				Text2.Text = "25.4"
-			ElseIf Combo1.Text >= 8 And Combo1.Text <= 16 Then 
+			ElseIf Combo1.Text > 7.5 And Combo1.Text <= 16 Then 
 				Text1.Text = "1-1/4"
 				Text2.Text = "31.8"
-			ElseIf Combo1.Text >= 17 And Combo1.Text <= 24 Then 
+			ElseIf Combo1.Text > 16 And Combo1.Text <= 24 Then 
 				Text1.Text = "1-1/2"
 				Text2.Text = "38.1"
-			ElseIf Combo1.Text >= 25 And Combo1.Text <= 48 Then 
+			ElseIf Combo1.Text > 24 And Combo1.Text <= 48 Then 
 				Text1.Text = "2"
 				Text2.Text = "50.8"
-			ElseIf Combo1.Text >= 49 And Combo1.Text <= 77 Then 
+			ElseIf Combo1.Text > 48 And Combo1.Text <= 77 Then 
 				Text1.Text = "2-1/2"
 				Text2.Text = "63.5"
-			ElseIf Combo1.Text >= 78 And Combo1.Text <= 140 Then 
+			ElseIf Combo1.Text > 77 And Combo1.Text <= 140 Then 
 				Text1.Text = "3"
 				Text2.Text = "76.2"
-			ElseIf Combo1.Text >= 141 And Combo1.Text <= 280 Then 
+			ElseIf Combo1.Text > 140 And Combo1.Text <= 280 Then 
 				Text1.Text = "4"
 				Text2.Text = "101.6"
-			ElseIf Combo1.Text >= 281 And Combo1.Text <= 500 Then 
+			ElseIf Combo1.Text > 280 And Combo1.Text <= 500 Then 
 				Text1.Text = "5"
 				Text2.Text = "127"
-			ElseIf Combo1.Text >= 501 And Combo1.Text <= 800 Then 
+			ElseIf Combo1.Text > 500 And Combo1.Text <= 800 Then 
 				Text1.Text = "6"
 				Text2.Text = "152.4"
-			ElseIf Combo1.Text >= 801 And Combo1.Text <= 1700 Then 
+			ElseIf Combo1.Text > 800 And Combo1.Text <= 1700 Then 
 				Text1.Text = "8"
 				Text2.Text = "203.2"
 			End If
@@ -58,40 +58,40 @@ Friend Class chilled
 	Private Sub Combo1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo1.SelectedIndexChanged
 		
 		If IsNumeric(Combo1.Text) Then
-			If Combo1.Text = 1 Or Combo1.Text = 2 Then
+			If Combo1.Text >= 1 And Combo1.Text <= 2 Then
 				Text1.Text = "1/2"
 				Text2.Text = "12.7"
-			ElseIf Combo1.Text = 3 Or Combo1.Text = 4 Then 
+			ElseIf Combo1.Text > 2 And Combo1.Text <= 4 Then 
 				Text1.Text = "3/4"
 				Text2.Text = "19"
-			ElseIf Combo1.Text >= 5 And Combo1.Text <= 7.5 Then 
+			ElseIf Combo1.Text > 4 And Combo1.Text <= 7.5 Then 
 				Text1.Text = "1"
 				Text2.Text = "25.4"
-			ElseIf Combo1.Text >= 8 And Combo1.Text <= 16 Then 
+			ElseIf Combo1.Text > 7.5 And Combo1.Text <= 16 Then 
 				Text1.Text = "1-1/4"
 				Text2.Text = "31.8"
-			ElseIf Combo1.Text >= 17 And Combo1.Text <= 24 Then 
+			ElseIf Combo1.Text > 16 And Combo1.Text <= 24 Then 
 				Text1.Text = "1-1/2"
 				Text2.Text = "38.1"
-			ElseIf Combo1.Text >= 25 And Combo1.Text <= 48 Then 
+			ElseIf Combo1.Text > 24 And Combo1.Text <= 48 Then 
 				Text1.Text = "2"
 				Text2.Text = "50.8"
-			ElseIf Combo1.Text >= 49 And Combo1.Text <= 77 Then 
+			ElseIf Combo1.Text > 48 And Combo1.Text <= 77 Then 
 				Text1.Text = "2-1/2"
 				Text2.Text = "63.5"
-			ElseIf Combo1.Text >= 78 And Combo1.Text <= 140 Then 
+			ElseIf Combo1.Text > 77 And Combo1.Text <= 140 Then 
 				Text1.Text = "3"
 				Text2.Text = "76.2"
-			ElseIf Combo1.Text >= 141 And Combo1.Text <= 280 Then 
+			ElseIf Combo1.Text > 140 And Combo1.Text <= 280 Then 
 				Text1.Text = "4"
 				Text2.Text = "101.6"
-			ElseIf Combo1.Text >= 281 And Combo1.Text <= 500 Then 
+			ElseIf Combo1.Text > 280 And Combo1.Text <= 500 Then 
 				Text1.Text = "5"
 				Text2.Text = "127"
-			ElseIf Combo1.Text >= 501 And Combo1.Text <= 800 Then 
+			ElseIf Combo1.Text > 500 And Combo1.Text <= 800 Then 
 				Text1.Text = "6"
 				Text2.Text = "152.4"
-			ElseIf Combo1.Text >= 801 And Combo1.Text <= 1700 Then 
+			ElseIf Combo1.Text > 800 And Combo1.Text <= 1700 Then 
 				Text1.Text = "8"
 				Text2.Text = "203.2"
 			End If
@@ -104,40 +104,40 @@ Friend Class chilled
 		
 		
 		If IsNumeric(Combo1.Text) Then
-			If Combo1.Text = 1 Or Combo1.Text = 2 Then
+			If Combo1.Text >= 1 And Combo1.Text <= 2 Then
 				Text1.Text = "1/2"
 				Text2.Text = "12.7"
-			ElseIf Combo1.Text = 3 Or Combo1.Text = 4 Then 
+			ElseIf Combo1.Text > 2 And Combo1.Text <= 4 Then 
 				Text1.Text = "3/4"
 				Text2.Text = "19"
-			ElseIf Combo1.Text >= 5 And Combo1.Text <= 7.5 Then 
+			ElseIf Combo1.Text > 4 And Combo1.Text <= 7.5 Then 
 				Text1.Text = "1"
 				Text2.Text = "25.4"
-			ElseIf Combo1.Text >= 8 And Combo1.Text <= 16 Then 
+			ElseIf Combo1.Text > 7.5 And Combo1.Text <= 16 Then 
 				Text1.Text = "1-1/4"
 				Text2.Text = "31.8"
-			ElseIf Combo1.Text >= 17 And Combo1.Text <= 24 Then 
+			ElseIf Combo1.Text > 16 And Combo1.Text <= 24 Then 
 				Text1.Text = "1-1/2"
 				Text2.Text = "38.1"
-			ElseIf Combo1.Text >= 25 And Combo1.Text <= 48 Then 
+			ElseIf Combo1.Text > 24 And Combo1.Text <= 48 Then 
 				Text1.Text = "2"
 				Text2.Text = "50.8"
-			ElseIf Combo1.Text >= 49 And Combo1.Text <= 77 Then 
+			ElseIf Combo1.Text > 48 And Combo1.Text <= 77 Then 
 				Text1.Text = "2-1/2"
 				Text2.Text = "63.5"
-			ElseIf Combo1.Text >= 78 And Combo1.Text <= 140 Then 
+			ElseIf Combo1.Text > 77 And Combo1.Text <= 140 Then 
 				Text1.Text = "3"
 				Text2.Text = "76.2"
-			ElseIf Combo1.Text >= 141 And Combo1.Text <= 280 Then 
+			ElseIf Combo1.Text > 140 And Combo1.Text <= 280 Then 
 				Text1.Text = "4"
 				Text2.Text = "101.6"
-			ElseIf Combo1.Text >= 281 And Combo1.Text <= 500 Then 
+			ElseIf Combo1.Text > 280 And Combo1.Text <= 500 Then 
 				Text1.Text = "5"
 				Text2.Text = "127"
-			ElseIf Combo1.Text >= 501 And Combo1.Text <= 800 Then 
+			ElseIf Combo1.Text > 500 And Combo1.Text <= 800 Then 
 				Text1.Text = "6"
 				Text2.Text = "152.4"
-			ElseIf Combo1.Text >= 801 And Combo1.Text <= 1700 Then 
+			ElseIf Combo1.Text > 800 And Combo1.Text <= 1700 Then 
 				Text1.Text = "8"
 				Text2.Text = "203.2"
 			End If

@@ -110,7 +110,7 @@
         '
         Me.text2.Size = New System.Drawing.Size(97, 21)
         Me.text2.Location = New System.Drawing.Point(128, 64)
-        Me.text2.Items.AddRange(New Object(){"*.dwg ", "*.exe"})
+        Me.text2.Items.AddRange(New Object(){"*.dwg", "*.exe"})
         Me.text2.Sorted = True
         Me.text2.TabIndex = 5
         Me.text2.Text = "*.dwg"

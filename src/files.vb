@@ -120,8 +120,4 @@ Dir1.Path = Drive1.Drive     'to change to reflect the contents of the new path
 
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        End
-    End Sub
-
 End Class

@@ -24,4 +24,8 @@ Partial Friend Class shahd
     Private Sub Label3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label3.Click
         Me.Close()
     End Sub
+
+    Private Sub Label4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label4.Click
+        Me.Close()
+    End Sub
 End Class

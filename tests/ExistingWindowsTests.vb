@@ -14,10 +14,12 @@ Public Class ExistingWindowsTests
     End Sub
 
     <Fact>
-    Sub EnergyConvertsKilowattHours()
+    Sub EnergyConvertsKilowattHoursAndJoules()
         Dim w = Open(Of Global.draftsman.EnergyConverterForm)("energy")
         Type(w.Text2, "2")
         Assert.Equal({"7200000", "2.682", "734000", "1717.68", "6826"}, {w.Text1.Text, w.Text3.Text, w.Text4.Text, w.Text5.Text, w.Text6.Text})
+        Type(w.Text1, "1000")
+        Assert.Equal("0.239", w.Text5.Text)
     End Sub
 
     <Fact>
@@ -71,6 +73,8 @@ Public Class ExistingWindowsTests
         Dim w = Open(Of Global.draftsman.chilled)("ch")
         w.Combo1.Text = "10"
         Assert.Equal({"1-1/4", "31.8"}, {w.Text1.Text, w.Text2.Text})
+        w.Combo1.Text = "16.5"
+        Assert.Equal({"1-1/2", "38.1"}, {w.Text1.Text, w.Text2.Text})
     End Sub
 
     <Fact>
@@ -116,7 +120,7 @@ Public Class ExistingWindowsTests
         Type(w.FrictionBox, "0.01")
         Type(w.DiameterBox, "0.3")
         Type(w.VelocityBox, "3")
-        Assert.Equal({"0.0611620795", "0.4591836735", "0.2295918367"}, {w.Text1.Text, w.Text2.Text, w.Text3.Text})
+        Assert.Equal({"0.0611620795", "0.2295918367", "0.4591836735"}, {w.Text1.Text, w.Text2.Text, w.Text3.Text})
     End Sub
 
     <Fact>
@@ -138,6 +142,9 @@ Public Class ExistingWindowsTests
     Sub CertificateClosesOnAClick()
         Dim w = Open(Of Global.draftsman.shahd)("ri")
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(w, {EventArgs.Empty})
+        Assert.True(w.IsDisposed)
+        w = Open(Of Global.draftsman.shahd)("ri")
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(w.Label4, {EventArgs.Empty})
         Assert.True(w.IsDisposed)
     End Sub
 

@@ -10,7 +10,7 @@ Public Class FilesWindowTests
         File.WriteAllText(Path.Combine(root, "one", "notes.txt"), "")
         Dim window = Open(Of Global.draftsman.files)("fiiles")
         window.Dir1.Path = root
-        window.text2.Text = "*.dwg"
+        window.text2.SelectedIndex = 0
         window.Command2.PerformClick()
         Assert.Equal({"plan.dwg", "detail.dwg"}, window.List1.Items.Cast(Of String)())
         Assert.Equal(" عدد الملفات التى وجدت هو >> 2 عدد المجلدات هو >> 3", window.Text3.Text)
@@ -19,5 +19,7 @@ Public Class FilesWindowTests
         Dim before = If(File.Exists(data), File.ReadAllText(data), "")
         window.Command1.PerformClick()
         Assert.Equal(before & "plan.dwg" & vbCrLf & "detail.dwg" & vbCrLf, File.ReadAllText(data))
+        window.Close()
+        Assert.True(Global.draftsman.My.MyProject.Forms.main_Renamed.Visible)
     End Sub
 End Class
