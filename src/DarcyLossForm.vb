@@ -33,10 +33,10 @@ Friend Class DarcyLossForm
             Text1.Text = VB6.Format(4 * FrictionBox.Text * VelocityBox.Text ^ 2 / (19.62 * DiameterBox.Text), "0.0000000000")
         End If
         ' Entry and exit losses depend only on velocity, so only this box updates them. For
-        ' example, v 2 gives 0.1020408163 at the entrance and 0.2040816327 at the exit.
+        ' example, v 2 gives 0.1019367992 at the entrance and 0.2038735984 at the exit.
         If VB.IsNumeric(VelocityBox.Text) Then
-            Text2.Text = VB6.Format(0.5 * VelocityBox.Text ^ 2 / 19.6, "0.0000000000")
-            Text3.Text = VB6.Format(1 * VelocityBox.Text ^ 2 / 19.6, "0.0000000000")
+            Text2.Text = VB6.Format(0.5 * VelocityBox.Text ^ 2 / 19.62, "0.0000000000")
+            Text3.Text = VB6.Format(1 * VelocityBox.Text ^ 2 / 19.62, "0.0000000000")
         End If
     End Sub
     Private Sub VelocityBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VelocityBox.TextChanged

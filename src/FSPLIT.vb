@@ -1,21 +1,29 @@
 Friend Class FSPLIT
 
+	''' <summary>
+	''' The box whose KeyUp is writing COMBO1. COMBO1's TextChanged and SelectedIndexChanged leave
+	''' that box as it is being typed.
+	''' </summary>
+	Dim typedBox As Object
+
 	Private Sub Combo1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMBO1.TextChanged
 
 
 	    ' Text2 is tons, Text3 horsepower and Text1 kilowatts; 24000 BTU gives 2, 3 and about 7.
-	    ' Empty or non-numeric text makes the implicit conversion throw.
-	    Text2.Text = COMBO1.Text / 12000
-        Text3.Text = COMBO1.Text / 8000
-        Text1.Text = COMBO1.Text / 3428.57
+	    ' Empty or non-numeric text leaves the three boxes as they are.
+	    If IsNumeric(COMBO1.Text) Then
+	        If typedBox IsNot Text2 Then Text2.Text = COMBO1.Text / 12000
+	        If typedBox IsNot Text3 Then Text3.Text = COMBO1.Text / 8000
+	        If typedBox IsNot Text1 Then Text1.Text = COMBO1.Text / 3428.57
+	    End If
 
 	End Sub
 
 	Private Sub COMBO1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMBO1.SelectedIndexChanged
 
-		Text2.Text = COMBO1.Text / 12000
-        Text3.Text = COMBO1.Text / 8000
-        Text1.Text = COMBO1.Text / 3428.57
+		If typedBox IsNot Text2 Then Text2.Text = COMBO1.Text / 12000
+        If typedBox IsNot Text3 Then Text3.Text = COMBO1.Text / 8000
+        If typedBox IsNot Text1 Then Text1.Text = COMBO1.Text / 3428.57
 
 	End Sub
 
@@ -34,11 +42,15 @@ Friend Class FSPLIT
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-        Text3.Text = Text1.Text/2.3446
-        Text2.Text = Text1.Text*.2844
-        ' Setting COMBO1.Text raises TextChanged, which recomputes all three boxes from BTU,
-        ' including Text1.
-        COMBO1.Text = Text1.Text*3428.57
+        If IsNumeric(Text1.Text) Then
+            Text3.Text = Text1.Text/2.3446
+            Text2.Text = Text1.Text*.2844
+            ' Setting COMBO1.Text raises TextChanged, which recomputes the other two boxes from
+            ' BTU and leaves Text1 as typed.
+            typedBox = Text1
+            COMBO1.Text = Text1.Text*3428.57
+            typedBox = Nothing
+        End If
 
 
     End Sub
@@ -47,11 +59,15 @@ Friend Class FSPLIT
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-        ' This raises TextChanged first, so the next two lines overwrite its Text3 and Text1
-        ' values.
-        COMBO1.Text = Text2.Text*12000
-        Text3.Text = Text2.Text*1.5
-        Text1.Text = Text2.Text*3.5169
+        If IsNumeric(Text2.Text) Then
+            ' This raises TextChanged first, so the next two lines overwrite its Text3 and Text1
+            ' values.
+            typedBox = Text2
+            COMBO1.Text = Text2.Text*12000
+            typedBox = Nothing
+            Text3.Text = Text2.Text*1.5
+            Text1.Text = Text2.Text*3.5169
+        End If
 
 
     End Sub
@@ -60,8 +76,12 @@ Friend Class FSPLIT
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-        COMBO1.Text = Text3.Text*8000
-        Text2.Text = Text3.Text/1.5
-        Text1.Text = Text3.Text*2.3446
+        If IsNumeric(Text3.Text) Then
+            typedBox = Text3
+            COMBO1.Text = Text3.Text*8000
+            typedBox = Nothing
+            Text2.Text = Text3.Text/1.5
+            Text1.Text = Text3.Text*2.3446
+        End If
     End Sub
 End Class

@@ -24,7 +24,7 @@ Friend Class WaterTankForm
 			If IsNumeric(Text19.Text) = True Then
 				' Area times 1.0763 gpd. For example, 100 square metres gives 107.63. The result
 				' is only refreshed while Text19 holds a numeric value.
-				Text20.Text = Val(CStr(CDbl(Text19.Text) * 1.0763))
+				Text20.Text = CStr(CDbl(Text19.Text) * 1.0763)
 			End If
 		Else
 			' Text21 sits at the same position as Text19, so only one of them may be visible at a
@@ -37,10 +37,10 @@ Friend Class WaterTankForm
 			Label29.Visible = False
 			' A blank or non-numeric count leaves its variable unset rather than assigned.
 			If IsNumeric(Text21.Text) = True Then
-				carCount = Val(Text21.Text)
+				carCount = CDbl(Text21.Text)
 			End If
 			If IsNumeric(Text22.Text) = True Then
-				staffCount = Val(Text22.Text)
+				staffCount = CDbl(Text22.Text)
 			End If
 			' Cars times 1.25 times 6, plus staff times 20. For example, 10 cars and 5 staff give
 			' 75 + 100 = 175.
@@ -61,10 +61,10 @@ Friend Class WaterTankForm
 			rate = 25
 		End If
 		If IsNumeric(Text23.Text) = True Then
-			officers = Val(Text23.Text)
+			officers = CDbl(Text23.Text)
 		End If
 		If IsNumeric(Text24.Text) = True Then
-			prisoners = Val(Text24.Text)
+			prisoners = CDbl(Text24.Text)
 		End If
 		If Option3.Checked = True Then
 			' For example, 10 officers and 100 prisoners with the kitchen unchecked give 200 +

@@ -71,9 +71,11 @@ ExitPoint:
         Exit Function
 
 ErrHand: 'Label Used by 'on error goto ErrHand'
-        ' A failure while scanning a .sys entry skips to the next entry. Any other error stops
-        ' this folder's search after the message.
+        ' A failure while scanning a .sys entry skips to the next entry, and one while reading a
+        ' found .sys file's size goes on past that line. Any other error stops this folder's
+        ' search after the message.
         If Strings.Right(Filename, 4) = ".sys" Then Resume NextEntry
+        If Strings.Right(tempName, 4) = ".sys" Then Resume Next
         MsgBox("Error: " & Err.Number & " - " & Err.Description, , "Unexpected Error")
         Resume ExitPoint
     End Function

@@ -1,4 +1,6 @@
+Imports System.Globalization
 Imports System.Reflection
+Imports System.Threading
 
 ''' <summary>
 ''' The windows that were in the program before the menu was joined, each opened through its
@@ -11,6 +13,31 @@ Public Class ExistingWindowsTests
         Type(w.Text1, "2")
         Assert.Equal({"2000", "200000", "2000000", "1.24300807955252", "2187.22659667542", "6561.67979002625", "78740.157480315"},
                      {w.Text2.Text, w.Text3.Text, w.Text4.Text, w.Text5.Text, w.Text6.Text, w.Text7.Text, w.Text8.Text})
+        Type(w.Text1, "1,000")
+        Assert.Equal("1000000", w.Text2.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Where the decimal separator is a comma, results are still computed with their fractions.
+    ''' </summary>
+    <Fact>
+    Sub FractionsSurviveACommaDecimalCulture()
+        Dim culture = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+        Try
+            Dim lengths = Open(Of Global.draftsman.length)("length1")
+            Type(lengths.Text2, "2.5")
+            Assert.Equal("250", lengths.Text3.Text)
+            Dim energies = Open(Of Global.draftsman.EnergyConverterForm)("energy")
+            Type(energies.Text2, "1.5")
+            Assert.Equal("5400000", energies.Text1.Text)
+            Dim tank = Open(Of Global.draftsman.WaterTankForm)("capacity")
+            tank.building.SelectedIndex = 9
+            Type(tank.Text19, "200")
+            Assert.Equal("215,26", tank.Text20.Text)
+        Finally
+            Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
@@ -38,6 +65,14 @@ Public Class ExistingWindowsTests
         Assert.Equal({"2", "3", "7.00000291666788"}, {w.Text2.Text, w.Text3.Text, w.Text1.Text})
         Type(w.Text2, "1")
         Assert.Equal({"12000", "1.5", "3.5169"}, {w.COMBO1.Text, w.Text3.Text, w.Text1.Text})
+        ' The box being typed in keeps its text, and an empty or non-numeric box changes nothing.
+        For Each box In {w.Text1, w.Text2, w.Text3}
+            Type(box, "2.")
+            Assert.Equal("2.", box.Text)
+            Type(box, "")
+        Next
+        w.COMBO1.Text = "x"
+        Assert.Equal({"1.33333333333333", "4.6892"}, {w.Text2.Text, w.Text1.Text})
     End Sub
 
     <Fact>
@@ -112,6 +147,8 @@ Public Class ExistingWindowsTests
         Assert.Equal("4100", w.Text25.Text)
         w.Option4.Checked = True
         Assert.Equal("600", w.Text25.Text)
+        Type(w.Text24, "1,000")
+        Assert.Equal("10100", w.Text25.Text)
     End Sub
 
     <Fact>
@@ -120,7 +157,7 @@ Public Class ExistingWindowsTests
         Type(w.FrictionBox, "0.01")
         Type(w.DiameterBox, "0.3")
         Type(w.VelocityBox, "3")
-        Assert.Equal({"0.0611620795", "0.2295918367", "0.4591836735"}, {w.Text1.Text, w.Text2.Text, w.Text3.Text})
+        Assert.Equal({"0.0611620795", "0.2293577982", "0.4587155963"}, {w.Text1.Text, w.Text2.Text, w.Text3.Text})
     End Sub
 
     <Fact>

@@ -22,4 +22,21 @@ Public Class FilesWindowTests
         window.Close()
         Assert.True(Global.draftsman.My.MyProject.Forms.main_Renamed.Visible)
     End Sub
+
+    <Fact> Sub AFoundSysFileWhoseSizeCannotBeReadLeavesTheSearchGoing()
+        Dim root = Path.Combine(Path.GetTempPath(), "draftsman-sys-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(root, "sub"))
+        File.WriteAllText(Path.Combine(root, "sub", "c.sys"), "")
+        ' Under MONO_IOMAP=all the backslash in this name reads as a folder, so its size can't be read.
+        Process.Start("touch", """" & root & "/x\y.sys""").WaitForExit()
+        Dim window = Open(Of Global.draftsman.files)("fiiles")
+        window.Dir1.Path = root
+        window.text2.Text = "*.sys"
+        ' A message box that stops the search is closed, so that the assertion below fails.
+        Dim closer As New Timer With {.Interval = 2000, .Enabled = True}
+        AddHandler closer.Tick, Sub() Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Modal).ToList().ForEach(Sub(f) f.Close())
+        window.Command2.PerformClick()
+        closer.Dispose()
+        Assert.Equal({"x\y.sys", "c.sys"}, window.List1.Items.Cast(Of String)())
+    End Sub
 End Class
