@@ -40,7 +40,7 @@ Partial Friend Class SizeChartForm
 	''' Each of the 21 combos gets the strings "0" to "20" in order, so an item's index equals its
 	''' count. Nothing is selected here, so each combo's Text stays at whatever it held before Load.
 	''' </summary>
-	Private Sub ffuc_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+	Private Sub SizeChartForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		
 		' The items are added as strings, not numbers, because the calculations read the combo's
 		' Text and convert it themselves. Any new item must still be text that converts to a
