@@ -10,8 +10,6 @@ Imports Microsoft.VisualBasic.Compatibility
 Friend Class DarcyLossForm
 	Inherits System.Windows.Forms.Form
     Private Sub DiameterBox_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles DiameterBox.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' While any box is not numeric, the previous result is left as it was.
         If VB.IsNumeric(VelocityBox.Text) And VB.IsNumeric(DiameterBox.Text) And VB.IsNumeric(FrictionBox.Text) Then
             ' 19.62 is 2g. Example: f 0.005, v 2, D 0.5 gives 0.08 / 9.81 = 0.0081549439. A
@@ -20,15 +18,11 @@ Friend Class DarcyLossForm
         End If
     End Sub
     Private Sub FrictionBox_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles FrictionBox.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         If VB.IsNumeric(VelocityBox.Text) And VB.IsNumeric(DiameterBox.Text) And VB.IsNumeric(FrictionBox.Text) Then
             Text1.Text = VB6.Format(4 * FrictionBox.Text * VelocityBox.Text ^ 2 / (19.62 * DiameterBox.Text), "0.0000000000")
         End If
     End Sub
     Private Sub VelocityBox_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles VelocityBox.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         If VB.IsNumeric(VelocityBox.Text) And VB.IsNumeric(DiameterBox.Text) And VB.IsNumeric(FrictionBox.Text) Then
             Text1.Text = VB6.Format(4 * FrictionBox.Text * VelocityBox.Text ^ 2 / (19.62 * DiameterBox.Text), "0.0000000000")
         End If

@@ -11,8 +11,6 @@ Friend Class EnergyConverterForm
 	''' the boxes never re-trigger each other.
 	''' </summary>
 	Private Sub Text1_KeyUp(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text1.KeyUp
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim j As Double
 		' Val reads only the leading number, so empty or non-numeric text gives 0 everywhere.
 		j = Val(Text1.Text)
@@ -25,8 +23,6 @@ Friend Class EnergyConverterForm
 		Text6.Text = CStr(j * 0.000948)
 	End Sub
 	Private Sub Text2_KeyUp(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text2.KeyUp
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim j As Double
 		j = Val(Text2.Text)
 		Text1.Text = CStr(j * 3600000)
@@ -36,8 +32,6 @@ Friend Class EnergyConverterForm
 		Text6.Text = CStr(j * 3413)
 	End Sub
 	Private Sub Text3_KeyUp(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text3.KeyUp
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim j As Double
 		j = Val(Text3.Text)
 		Text1.Text = CStr(j * 2680000)
@@ -47,8 +41,6 @@ Friend Class EnergyConverterForm
 		Text6.Text = CStr(j * 2545)
 	End Sub
 	Private Sub Text4_KeyUp(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text4.KeyUp
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim j As Double
 		j = Val(Text4.Text)
 		Text1.Text = CStr(j * 9.807)
@@ -58,8 +50,6 @@ Friend Class EnergyConverterForm
 		Text6.Text = CStr(j * 0.00929)
 	End Sub
 	Private Sub Text5_KeyUp(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text5.KeyUp
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim j As Double
 		j = Val(Text5.Text)
 		Text1.Text = CStr(j * 4186)
@@ -69,8 +59,6 @@ Friend Class EnergyConverterForm
 		Text6.Text = CStr(j * 3.96)
 	End Sub
 	Private Sub Text6_KeyUp(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text6.KeyUp
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim j As Double
 		j = Val(Text6.Text)
 		Text1.Text = CStr(j * 1055)

@@ -39,9 +39,6 @@ Friend Class FSPLIT
 	End Sub
 
 	Private Sub Text1_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text1.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
         If IsNumeric(Text1.Text) Then
             Text3.Text = Text1.Text/2.3446
             Text2.Text = Text1.Text*.2844
@@ -56,9 +53,6 @@ Friend Class FSPLIT
     End Sub
 
     Private Sub Text2_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text2.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
         If IsNumeric(Text2.Text) Then
             ' This raises TextChanged first, so the next two lines overwrite its Text3 and Text1
             ' values.
@@ -73,9 +67,6 @@ Friend Class FSPLIT
     End Sub
 
     Private Sub Text3_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text3.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
         If IsNumeric(Text3.Text) Then
             typedBox = Text3
             COMBO1.Text = Text3.Text*8000

@@ -41,8 +41,6 @@ Friend Class PipeSizeForm
 	End Sub
 	
 	Private Sub Text1_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text1.KeyUp
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		If IsNumeric(Me.Text1.Text) And IsNumeric(Me.Text2.Text) Then
 			Me.Text3.Text = Me.Text1.Text * Me.Text2.Text * 1.35
 			Me.Text5.Text = Val(((Me.Text3.Text)) / (45))
@@ -109,8 +107,6 @@ Friend Class PipeSizeForm
 	End Sub
 	
 	Private Sub Text4_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text4.KeyUp
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		If IsNumeric(Me.Text3.Text) And IsNumeric(Me.Text6.Text) And IsNumeric(Me.Text4.Text) Then
 			soso = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
 			If soso <= 59 Then

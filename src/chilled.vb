@@ -99,10 +99,6 @@ Friend Class chilled
 		
 	End Sub
 	Private Sub Combo1_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Combo1.KeyUp
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		
-		
 		If IsNumeric(Combo1.Text) Then
 			If Combo1.Text >= 1 And Combo1.Text <= 2 Then
 				Text1.Text = "1/2"

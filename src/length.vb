@@ -5,9 +5,6 @@
 Friend Class length
     Inherits System.Windows.Forms.Form
     Private Sub Text1_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text1.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' Only this box is guarded. On empty or non-numeric text the other seven keep their
         ' previous values. The other handlers let Val turn such text into 0, so they fill the
         ' other boxes with zeros.
@@ -27,8 +24,6 @@ Friend Class length
         End If
     End Sub
     Private Sub Text2_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text2.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim result As Double
         ' Setting another box's Text raises TextChanged, not KeyUp, so these assignments do not
         ' start that box's handler.
@@ -43,8 +38,6 @@ Friend Class length
         Text8.Text = CStr(result * 39.3700787) ' بوصة
     End Sub
     Private Sub Text3_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text3.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim result As Double
         result = Val(Text3.Text)
         Text1.Text = CStr(result / 100000) ' كيلو متر
@@ -56,8 +49,6 @@ Friend Class length
         Text8.Text = CStr(result * 0.39370079) ' بوصة
     End Sub
     Private Sub Text4_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text4.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim result As Double
         result = Val(Text4.Text)
         Text1.Text = CStr(result / 1000000) ' كيلو متر
@@ -69,8 +60,6 @@ Friend Class length
         Text8.Text = CStr(result * 0.03937008) ' بوصة
     End Sub
     Private Sub Text5_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text5.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim result As Double
         result = Val(Text5.Text)
         Text1.Text = CStr(result * 1.609) ' كيلو متر
@@ -82,8 +71,6 @@ Friend Class length
         Text8.Text = CStr(result * 63346.4567) ' بوصة
     End Sub
     Private Sub Text6_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text6.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim result As Double
         result = Val(Text6.Text)
         Text1.Text = CStr(result * 0.0009144) ' كيلو متر
@@ -96,8 +83,6 @@ Friend Class length
         Text8.Text = CStr(result * 36) ' بوصة
     End Sub
     Private Sub Text7_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text7.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim result As Double
         result = Val(Text7.Text)
         Text1.Text = CStr(result * 0.0003048) ' كيلو متر
@@ -109,8 +94,6 @@ Friend Class length
         Text8.Text = CStr(result * 12) ' بوصة
     End Sub
     Private Sub Text8_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text8.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim result As Double
         result = Val(Text8.Text)
         Text1.Text = CStr(result * 0.0000254) ' كيلو متر
