@@ -185,11 +185,7 @@ Friend Class main_Renamed
         System.Diagnostics.Process.Start("   https://blog.example/2009/05/08/dis/")
     End Sub
 
-    ''' <summary>
-    ''' The method name is misleading: the Handles clause binds it to evail. ToolStripMenuItem1
-    ''' itself has no Click handler in this file. When renaming, keep the Handles clauses unchanged.
-    ''' </summary>
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles evail.Click
+    Private Sub evail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles evail.Click
         System.Diagnostics.Process.Start(" https://blog.example/2011/09/09/evail/")
     End Sub
 
@@ -213,7 +209,7 @@ Friend Class main_Renamed
     ''' This item's runtime Name is "re", and its resource key is "re" as well. Code that looks
     ''' items up by Name must use "re", not the field name.
     ''' </summary>
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadiusEquationMenuItem.Click
+    Private Sub RadiusEquationMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadiusEquationMenuItem.Click
         radius.Show()
     End Sub
 
@@ -241,10 +237,7 @@ Friend Class main_Renamed
         PmpToolStripMenuItem.Text = "pmp"
     End Sub
 
-    ''' <summary>
-    ''' Despite the name, this handler is bound to datesmenu through its Handles clause.
-    ''' </summary>
-    Private Sub ToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles datesmenu.Click
+    Private Sub datesmenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles datesmenu.Click
         dates.Show()
     End Sub
 
