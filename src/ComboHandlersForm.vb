@@ -1,25 +1,25 @@
 Partial Class ComboHandlersForm
 	Inherits System.Windows.Forms.Form
     Private Sub Combo1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo1.TextChanged
-        dd()
+        ShowGauge()
     End Sub
 
     ''' <summary>
-    ''' Choosing an item from the list also changes its text, so dd may run twice for one pick: once
-    ''' from here and once from TextChanged.
+    ''' Choosing an item from the list also changes its text, so ShowGauge may run twice for one
+    ''' pick: once from here and once from TextChanged.
     ''' </summary>
     Private Sub Combo1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo1.SelectedIndexChanged
-        dd()
+        ShowGauge()
     End Sub
     Private Sub Combo1_Scroll()
-        dd()
+        ShowGauge()
     End Sub
     Private Sub Combo2_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo2.TextChanged
-        dd()
+        ShowGauge()
     End Sub
 
     Private Sub Combo2_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo2.SelectedIndexChanged
-        dd()
+        ShowGauge()
     End Sub
 
     ''' <summary>
@@ -27,7 +27,7 @@ Partial Class ComboHandlersForm
     ''' reads only the two boxes, so running twice for one pick gives the same result. While either
     ''' box is not numeric, Text1 keeps its previous value.
     ''' </summary>
-    Private Sub dd()
+    Private Sub ShowGauge()
         If IsNumeric(Combo1.Text) And IsNumeric(Combo2.Text) Then
             Select Case Math.Max(CDbl(Combo1.Text), CDbl(Combo2.Text))
                 Case Is <= 12

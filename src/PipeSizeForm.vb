@@ -9,7 +9,7 @@ Friend Class PipeSizeForm
     ''' Shared by all handlers. It only carries the per-pipe figure from the division to the band
     ''' test.
     ''' </summary>
-    Dim soso As Double
+    Dim perPipe As Double
 	
 	Private Sub Text1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.TextChanged
 		If IsNumeric(Me.Text1.Text) And IsNumeric(Me.Text2.Text) Then
@@ -22,19 +22,19 @@ Friend Class PipeSizeForm
 			' Gas per room nozzle times the nozzles on the pipe, so 108 / 6 * 2 = 36 falls in the
 			' "1/2" band. A zero in Text4 gives a non-finite Double here rather than an exception,
 			' and that value matches no band.
-			soso = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
+			perPipe = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
 			' A value above 1045 matches no branch and leaves Text7 unchanged.
-			If soso <= 59 Then
+			If perPipe <= 59 Then
 				Me.Text7.Text = "1/2"
-			ElseIf soso <= 123 And soso > 59 Then 
+			ElseIf perPipe <= 123 And perPipe > 59 Then 
 				Me.Text7.Text = "3/4"
-			ElseIf soso <= 177 And soso > 123 Then 
+			ElseIf perPipe <= 177 And perPipe > 123 Then 
 				Me.Text7.Text = "1"
-			ElseIf soso <= 363 And soso > 177 Then 
+			ElseIf perPipe <= 363 And perPipe > 177 Then 
 				Me.Text7.Text = "11/4"
-			ElseIf soso <= 545 And soso > 363 Then 
+			ElseIf perPipe <= 545 And perPipe > 363 Then 
 				Me.Text7.Text = "11/2"
-			ElseIf soso <= 1045 And soso > 545 Then 
+			ElseIf perPipe <= 1045 And perPipe > 545 Then 
 				Me.Text7.Text = "2"
 			End If
 		End If
@@ -46,18 +46,18 @@ Friend Class PipeSizeForm
 			Me.Text5.Text = Val(((Me.Text3.Text)) / (45))
 		End If
 		If IsNumeric(Me.Text3.Text) And IsNumeric(Me.Text6.Text) And IsNumeric(Me.Text4.Text) Then
-			soso = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
-			If soso <= 59 Then
+			perPipe = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
+			If perPipe <= 59 Then
 				Me.Text7.Text = "1/2"
-			ElseIf soso <= 123 And soso > 59 Then 
+			ElseIf perPipe <= 123 And perPipe > 59 Then 
 				Me.Text7.Text = "3/4"
-			ElseIf soso <= 177 And soso > 123 Then 
+			ElseIf perPipe <= 177 And perPipe > 123 Then 
 				Me.Text7.Text = "1"
-			ElseIf soso <= 363 And soso > 177 Then 
+			ElseIf perPipe <= 363 And perPipe > 177 Then 
 				Me.Text7.Text = "11/4"
-			ElseIf soso <= 545 And soso > 363 Then 
+			ElseIf perPipe <= 545 And perPipe > 363 Then 
 				Me.Text7.Text = "11/2"
-			ElseIf soso <= 1045 And soso > 545 Then 
+			ElseIf perPipe <= 1045 And perPipe > 545 Then 
 				Me.Text7.Text = "2"
 			End If
 		End If
@@ -70,18 +70,18 @@ Friend Class PipeSizeForm
 			Me.Text5.Text = Val(((Me.Text3.Text)) / (45))
 		End If
 		If IsNumeric(Me.Text3.Text) And IsNumeric(Me.Text6.Text) And IsNumeric(Me.Text4.Text) Then
-			soso = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
-			If soso <= 59 Then
+			perPipe = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
+			If perPipe <= 59 Then
 				Me.Text7.Text = "1/2"
-			ElseIf soso <= 123 And soso > 59 Then 
+			ElseIf perPipe <= 123 And perPipe > 59 Then 
 				Me.Text7.Text = "3/4"
-			ElseIf soso <= 177 And soso > 123 Then 
+			ElseIf perPipe <= 177 And perPipe > 123 Then 
 				Me.Text7.Text = "1"
-			ElseIf soso <= 363 And soso > 177 Then 
+			ElseIf perPipe <= 363 And perPipe > 177 Then 
 				Me.Text7.Text = "11/4"
-			ElseIf soso <= 545 And soso > 363 Then 
+			ElseIf perPipe <= 545 And perPipe > 363 Then 
 				Me.Text7.Text = "11/2"
-			ElseIf soso <= 1045 And soso > 545 Then 
+			ElseIf perPipe <= 1045 And perPipe > 545 Then 
 				Me.Text7.Text = "2"
 			End If
 		End If
@@ -89,18 +89,18 @@ Friend Class PipeSizeForm
 	
 	Private Sub Text4_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text4.TextChanged
 		If IsNumeric(Me.Text3.Text) And IsNumeric(Me.Text6.Text) And IsNumeric(Me.Text4.Text) Then
-			soso = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
-			If soso <= 59 Then
+			perPipe = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
+			If perPipe <= 59 Then
 				Me.Text7.Text = "1/2"
-			ElseIf soso <= 123 And soso > 59 Then 
+			ElseIf perPipe <= 123 And perPipe > 59 Then 
 				Me.Text7.Text = "3/4"
-			ElseIf soso <= 177 And soso > 123 Then 
+			ElseIf perPipe <= 177 And perPipe > 123 Then 
 				Me.Text7.Text = "1"
-			ElseIf soso <= 363 And soso > 177 Then 
+			ElseIf perPipe <= 363 And perPipe > 177 Then 
 				Me.Text7.Text = "11/4"
-			ElseIf soso <= 545 And soso > 363 Then 
+			ElseIf perPipe <= 545 And perPipe > 363 Then 
 				Me.Text7.Text = "11/2"
-			ElseIf soso <= 1045 And soso > 545 Then 
+			ElseIf perPipe <= 1045 And perPipe > 545 Then 
 				Me.Text7.Text = "2"
 			End If
 		End If
@@ -108,18 +108,18 @@ Friend Class PipeSizeForm
 	
 	Private Sub Text4_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text4.KeyUp
 		If IsNumeric(Me.Text3.Text) And IsNumeric(Me.Text6.Text) And IsNumeric(Me.Text4.Text) Then
-			soso = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
-			If soso <= 59 Then
+			perPipe = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
+			If perPipe <= 59 Then
 				Me.Text7.Text = "1/2"
-			ElseIf soso <= 123 And soso > 59 Then 
+			ElseIf perPipe <= 123 And perPipe > 59 Then 
 				Me.Text7.Text = "3/4"
-			ElseIf soso <= 177 And soso > 123 Then 
+			ElseIf perPipe <= 177 And perPipe > 123 Then 
 				Me.Text7.Text = "1"
-			ElseIf soso <= 363 And soso > 177 Then 
+			ElseIf perPipe <= 363 And perPipe > 177 Then 
 				Me.Text7.Text = "11/4"
-			ElseIf soso <= 545 And soso > 363 Then 
+			ElseIf perPipe <= 545 And perPipe > 363 Then 
 				Me.Text7.Text = "11/2"
-			ElseIf soso <= 1045 And soso > 545 Then 
+			ElseIf perPipe <= 1045 And perPipe > 545 Then 
 				Me.Text7.Text = "2"
 			End If
 		End If
@@ -127,18 +127,18 @@ Friend Class PipeSizeForm
 	
 	Private Sub Text6_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text6.TextChanged
 		If IsNumeric(Me.Text3.Text) And IsNumeric(Me.Text6.Text) And IsNumeric(Me.Text4.Text) Then
-			soso = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
-			If soso <= 59 Then
+			perPipe = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
+			If perPipe <= 59 Then
 				Me.Text7.Text = "1/2"
-			ElseIf soso <= 123 And soso > 59 Then 
+			ElseIf perPipe <= 123 And perPipe > 59 Then 
 				Me.Text7.Text = "3/4"
-			ElseIf soso <= 177 And soso > 123 Then 
+			ElseIf perPipe <= 177 And perPipe > 123 Then 
 				Me.Text7.Text = "1"
-			ElseIf soso <= 363 And soso > 177 Then 
+			ElseIf perPipe <= 363 And perPipe > 177 Then 
 				Me.Text7.Text = "11/4"
-			ElseIf soso <= 545 And soso > 363 Then 
+			ElseIf perPipe <= 545 And perPipe > 363 Then 
 				Me.Text7.Text = "11/2"
-			ElseIf soso <= 1045 And soso > 545 Then 
+			ElseIf perPipe <= 1045 And perPipe > 545 Then 
 				Me.Text7.Text = "2"
 			End If
 		End If
