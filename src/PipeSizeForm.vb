@@ -16,7 +16,7 @@ Friend Class PipeSizeForm
 			' Area times height times 1.35, so 20 m2 and 4 m give 108. Text3 is written before the
 			' pipe check below, which reads it back from the text.
 			Me.Text3.Text = Me.Text1.Text * Me.Text2.Text * 1.35
-			Me.Text5.Text = Val(((Me.Text3.Text)) / (45))
+			Me.Text5.Text = Me.Text3.Text / 45
 		End If
 		If IsNumeric(Me.Text3.Text) And IsNumeric(Me.Text6.Text) And IsNumeric(Me.Text4.Text) Then
 			' Gas per room nozzle times the nozzles on the pipe, so 108 / 6 * 2 = 36 falls in the
@@ -43,7 +43,7 @@ Friend Class PipeSizeForm
 	Private Sub Text1_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text1.KeyUp
 		If IsNumeric(Me.Text1.Text) And IsNumeric(Me.Text2.Text) Then
 			Me.Text3.Text = Me.Text1.Text * Me.Text2.Text * 1.35
-			Me.Text5.Text = Val(((Me.Text3.Text)) / (45))
+			Me.Text5.Text = Me.Text3.Text / 45
 		End If
 		If IsNumeric(Me.Text3.Text) And IsNumeric(Me.Text6.Text) And IsNumeric(Me.Text4.Text) Then
 			perPipe = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)
@@ -67,7 +67,7 @@ Friend Class PipeSizeForm
 		If IsNumeric(Me.Text2.Text) And IsNumeric(Me.Text1.Text) Then
 			Me.Text3.Text = Me.Text1.Text * Me.Text2.Text * 1.35
 			' The raw quotient is shown, so 108 / 45 gives 2.4.
-			Me.Text5.Text = Val(((Me.Text3.Text)) / (45))
+			Me.Text5.Text = Me.Text3.Text / 45
 		End If
 		If IsNumeric(Me.Text3.Text) And IsNumeric(Me.Text6.Text) And IsNumeric(Me.Text4.Text) Then
 			perPipe = (Me.Text3.Text) / (Me.Text4.Text) * (Me.Text6.Text)

@@ -566,7 +566,7 @@ Partial Friend Class SizeChartForm
 	Private Sub Text1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.TextChanged
 		' Val returns 0 for empty text and stops at the first character it cannot read, so partial
 		' text here never throws. For example, 26 gallons times 3.785 gives 98.41 litres.
-		Me.Text2.Text = CStr(CDbl(Val(Me.Text1.Text)) * 3.785)
+		Me.Text2.Text = CStr(Val(Me.Text1.Text) * 3.785)
 		
 	End Sub
 	
@@ -577,11 +577,11 @@ Partial Friend Class SizeChartForm
 	''' </summary>
 	Function CalculateSetOne() As Object
 		
-		' With Option Strict Off, each Text is multiplied as a Double before Val runs. Val
-		' therefore only sees the product and cannot guard the raw text, which must already
-		' convert. Only Combo6, 7, 8 and 10 count toward volume. With all four at 1, the result is
-		' 3 + 12 + 12 + 8 = 35 gallons, which the Text1 handler turns into 132.475 litres.
-		Me.Text1.Text = CStr(CDbl(Val(CStr(Me.Combo6.Text * 3))) + CDbl(Val(CStr(Me.Combo7.Text * 12))) + CDbl(Val(CStr(Me.Combo8.Text * 12))) + CDbl(Val(CStr(Me.Combo10.Text * 8))))
+		' With Option Strict Off, each Text is converted to a Double as it is multiplied, so it
+		' must already hold a number. Only Combo6, 7, 8 and 10 count toward volume. With all four
+		' at 1, the result is 3 + 12 + 12 + 8 = 35 gallons, which the Text1 handler turns into
+		' 132.475 litres.
+		Me.Text1.Text = CStr(Me.Combo6.Text * 3 + Me.Combo7.Text * 12 + Me.Combo8.Text * 12 + Me.Combo10.Text * 8)
 		
 		' Combo9 counts here although it adds nothing to the volume. With Combo6 to Combo10 all at
 		' 1, the total is 1.5 + 3 + 3 + 2 + 3 = 12.5.
@@ -607,7 +607,7 @@ Partial Friend Class SizeChartForm
 		
 		' This uses the same volume weights as the first group, 3, 12, 12 and 8, applied to
 		' Combo13, 14, 15 and 19. With those four at 1, the volume is 35 gallons.
-		Me.Text1.Text = CStr(CDbl(Val(CStr(Me.Combo13.Text * 3))) + CDbl(Val(CStr(Me.Combo14.Text * 12))) + CDbl(Val(CStr(Me.Combo15.Text * 12))) + CDbl(Val(CStr(Me.Combo19.Text * 8))))
+		Me.Text1.Text = CStr(Me.Combo13.Text * 3 + Me.Combo14.Text * 12 + Me.Combo15.Text * 12 + Me.Combo19.Text * 8)
 		
 		' Combo11 and Combo12 are left out of this total. With Combo13 to Combo21 all at 1, it
 		' gives 0.75 + 1.5 + 1.5 + 2.25 + 2.25 + 1.5 + 1.5 + 2 + 2 = 15.25.
