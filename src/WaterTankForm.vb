@@ -54,8 +54,8 @@ Friend Class WaterTankForm
 	Function PRISON() As Object
 		Dim rate As Short
 		Dim officers, prisoners As Object
-		' CheckState 0 means unchecked. Checked and indeterminate both use 25.
-		If Check1.CheckState = 0 Then
+		' Checked and indeterminate both use 25.
+		If Check1.CheckState = CheckState.Unchecked Then
 			rate = 20
 		Else
 			rate = 25
