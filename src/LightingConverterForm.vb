@@ -5,12 +5,6 @@ Partial Class LightingConverterForm
 		InitializeComponent()
 	End Sub
 
-	Private Sub Text1_KeyUp(ByRef KeyCode As Short, ByRef Shift As Short)
-		Dim sourceBox As Object
-		Dim targetBox As Object
-		targetBox.Text = sourceBox.Text
-	End Sub
-
 	Private Sub Text5_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text5.KeyUp
 		' Multiplies by 0.0016, so 1 typed here shows 0.0016 in Text6. Text that is not numeric
 		' leaves Text6 unchanged.

@@ -92,7 +92,6 @@ ErrHand: 'Label Used by 'on error goto ErrHand'
 	End Sub
 	
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
-        Dim y As Integer
         Dim txtDirName As String
         Dim txtSearchStr As String
         Dim txtFileCount, txtDirCount As Short
@@ -103,17 +102,13 @@ ErrHand: 'Label Used by 'on error goto ErrHand'
         List1.Items.Clear()   ' Reset - to clear the list of "found" files
         txtDirName = Dir1.Path
         txtSearchStr = Me.text2.Text
-        y = FindFiles(txtDirName, txtSearchStr, txtFileCount, txtDirCount)
+        FindFiles(txtDirName, txtSearchStr, txtFileCount, txtDirCount)
 
         ' The + 1 counts the starting folder, so two subfolders show 3.
         Text3.Text = " عدد الملفات التى وجدت هو >> " & txtFileCount & " عدد المجلدات هو >> " & txtDirCount + 1
         Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub Command3_Click()
-        Dim hhh As Object
-        hhh.Show()
-    End Sub
     Private Sub Drive1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Drive1.SelectedIndexChanged
  
 On Error Resume Next        'sets the path, which causes the dirListBox1
